@@ -17,9 +17,6 @@ Public Class Form1
     ''' </summary>
     Public Sub changereg()
         Try
-            Dim user As String = Environment.UserDomainName & "\" & Environment.UserName
-            Dim acl As New System.Security.AccessControl.RegistrySecurity()
-            acl.AddAccessRule(New System.Security.AccessControl.RegistryAccessRule(user, System.Security.AccessControl.RegistryRights.QueryValues Or System.Security.AccessControl.RegistryRights.EnumerateSubKeys Or System.Security.AccessControl.RegistryRights.Notify Or System.Security.AccessControl.RegistryRights.Delete Or System.Security.AccessControl.RegistryRights.ReadPermissions, System.Security.AccessControl.InheritanceFlags.None, System.Security.AccessControl.PropagationFlags.None, System.Security.AccessControl.AccessControlType.Allow))
             My.Computer.Registry.ClassesRoot.CreateSubKey(".sb").SetValue("", "SongBank", Microsoft.Win32.RegistryValueKind.String)
             ' The shell replaces "%l" with the full path of the double-clicked file. Form1_Shown
             ' receives that path as the first command-line argument.

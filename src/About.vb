@@ -1,0 +1,3 @@
+Public Class About
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class Report
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class TrackSong
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class WhatsNew
+    Inherits System.Windows.Forms.Form
+End Class

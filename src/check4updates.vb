@@ -1,0 +1,3 @@
+Public Class check4updates
+    Inherits System.Windows.Forms.Form
+End Class

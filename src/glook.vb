@@ -1,0 +1,3 @@
+Public Class glook
+    Inherits System.Windows.Forms.Form
+End Class
