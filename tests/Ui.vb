@@ -78,6 +78,16 @@ Friend Module Ui
         Return file
     End Function
 
+    ''' <summary>Answers the next file dialog (Save or Open) as a user would: types this path and presses its button.</summary>
+    Public Sub PickFile(ByVal file As String)
+        OnDialog = Function(f As Form)
+                       f.Controls.OfType(Of ComboBox)().Last(Function(c) c.GetType() Is GetType(ComboBox)).Text = file
+                       f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
+                       OnDialog = Nothing
+                       Return True
+                   End Function
+    End Sub
+
     ''' <summary>Lets the program's own message loop run for a while, as a user's pause would.</summary>
     Public Sub Wait(Optional ByVal milliseconds As Integer = 300)
         Dim until = DateTime.Now.AddMilliseconds(milliseconds)
