@@ -1,3 +1,6 @@
+' The program runs once per process at a time: its forms are shared default instances.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Runs Song Bank inside a test as SongBank.exe runs it: My.Application.Run on one STA thread,
 ''' with Form1 as its main form. A second timer answers the message boxes that the program shows.
