@@ -1,0 +1,111 @@
+Public Class NewsongTests
+
+    Private Function Forms() As Song_Bank.My.MyProject.MyForms
+        Return Song_Bank.My.MyProject.Forms
+    End Function
+
+    ''' <summary>Opens the listed row as the context menu's "Open Song" does.</summary>
+    Private Sub OpenRow(ByVal main As Song_Bank.Form1, ByVal index As Integer)
+        main.ListView1.Items(index).Selected = True
+        main.OpenContainingFolderToolStripMenuItem.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub ANewSongIsSavedInTheFileOrderAndListed()
+        Dim folder = Ui.NewBank()
+        Dim pic = Path.Combine(folder, "cover.png"), audio = Path.Combine(folder, "demo.mp3")
+        Using b As New System.Drawing.Bitmap(4, 4)
+            b.Save(pic, System.Drawing.Imaging.ImageFormat.Png)
+        End Using
+        File.WriteAllText(audio, "x")
+        Ui.Run(New String() {},
+               Sub(main)
+                   main.NewToolStripMenuItem.PerformClick()
+                   Dim song = Forms.newsong
+                   song.sname.Text = "Delta"
+                   song.inspiration.Text = "rain"
+                   song.Albumtxt.Text = "Grey"
+                   song.lyrics.Text = "one" & vbNewLine & "two"
+                   Ui.PickFile(pic)
+                   song.Button1.PerformClick()
+                   Ui.PickFile(audio)
+                   song.Button2.PerformClick()
+                   song.Button4.PerformClick()
+                   Dim file = Path.Combine(folder, "Delta.sb"), today = Date.Now
+                   Dim lines = IO.File.ReadAllLines(file)
+                   Assert.Equal(21, lines.Length)
+                   Assert.Equal({"Delta", today.Month.ToString, today.Day.ToString, today.Year.ToString, "rain", audio, pic, "Grey", "one%0Atwo", "0"}, lines.Take(10))
+                   Assert.NotNull(song.PictureBox1.Image)
+                   Assert.Equal({"Delta", "Delta", "rain", "Grey", "Yes"}, {song.Text, main.ListView1.Items(0).Text, main.ListView1.Items(0).SubItems(2).Text, main.ListView1.Items(0).SubItems(3).Text, main.ListView1.Items(0).SubItems(5).Text})
+                   Assert.False(song.sname.Enabled)
+                   Assert.Equal(New FileInfo(file).Length & " Bytes", main.ToolStripStatusLabel5.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ASavedSongReopensAndSavingItAgainReplacesItsRow()
+        Dim folder = Ui.NewBank()
+        Ui.WriteSong(folder, "Alpha")
+        Dim audio = Path.Combine(folder, "demo.mp3")
+        File.WriteAllText(audio, "x")
+        Ui.Run(New String() {},
+               Sub(main)
+                   main.NewToolStripMenuItem.PerformClick()
+                   Dim song = Forms.newsong
+                   song.sname.Text = "Echo"
+                   song.inspiration.Text = "rain"
+                   song.Albumtxt.Text = "Grey"
+                   song.lyrics.Text = "one" & vbNewLine & "two"
+                   song.audioPath = audio
+                   song.Button4.PerformClick()
+                   song.Close()
+                   OpenRow(main, 1)
+                   song = Forms.newsong
+                   Assert.Equal({"Echo", "rain", "Grey", "one" & Environment.NewLine & "two", audio, "0"},
+                                {song.sname.Text, song.inspiration.Text, song.Albumtxt.Text, song.lyrics.Text, song.TextBox1.Text, song.key})
+                   song.Albumtxt.Text = "Teal"
+                   song.Button4.PerformClick()
+                   Assert.Equal({"Alpha|Blue", "Echo|Teal"}, main.ListView1.Items.Cast(Of ListViewItem).Select(Function(i) i.Text & "|" & i.SubItems(3).Text))
+                   Assert.Equal("Teal", File.ReadAllLines(Path.Combine(folder, "Echo.sb"))(7))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub KeyChordsAndInstrumentsComeBackFromTheChordsWindow()
+        Dim folder = Ui.NewBank()
+        Ui.Run(New String() {},
+               Sub(main)
+                   main.NewToolStripMenuItem.PerformClick()
+                   Forms.newsong.sname.Text = "Foxtrot"
+                   Forms.newsong.Button3.PerformClick()
+                   Dim chords = Forms.ipanel
+                   chords.ComboBox1.SelectedIndex = 4
+                   chords.TextBox1.Text = "Am"
+                   chords.CheckBox27.Checked = True
+                   chords.CheckBox47.Checked = True
+                   chords.Close()
+                   Dim lines = File.ReadAllLines(Path.Combine(folder, "Foxtrot.sb"))
+                   Assert.Equal({"4", "Am"}, {lines(9), lines(10)})
+                   Assert.Equal({26, 46}, lines(20).Split(" "c).Select(Function(t, i) If(t = "1", i, -1)).Where(Function(i) i >= 0))
+                   Forms.newsong.Close()
+                   OpenRow(main, 0)
+                   Forms.newsong.Button3.PerformClick()
+                   chords = Forms.ipanel
+                   Assert.Equal({"C", "Am"}, {chords.ComboBox1.Text, chords.TextBox1.Text})
+                   Assert.Equal({27, 47}, Enumerable.Range(1, 47).Where(Function(n) CType(chords.Controls.Find("CheckBox" & n, True)(0), CheckBox).Checked))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ASongWithoutATitleIsNotSaved()
+        Dim folder = Ui.NewBank()
+        Ui.Run(New String() {},
+               Sub(main)
+                   main.NewToolStripMenuItem.PerformClick()
+                   Forms.newsong.Button4.PerformClick()
+                   Assert.Equal("No Title", Ui.Captions.Last())
+                   Assert.Empty(Directory.GetFiles(folder))
+                   Assert.Empty(main.ListView1.Items)
+               End Sub)
+    End Sub
+End Class
