@@ -339,7 +339,7 @@ Public Class Form1
         Dim lines = My.Settings.ExtraExtra.Split(vbLf)
         For currentLine As Integer = 0 To lines.Length - 1
             Dim s As String = lines(currentLine)
-            If Not s.Trim = "" Then
+            If IO.File.Exists(s.Replace(vbCr, "")) Then
                 populate(s.Replace(vbCr, ""))
             End If
 
