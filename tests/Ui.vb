@@ -21,7 +21,7 @@ Friend Module Ui
     ''' closes Form1 and waits for the program to end. An exception in check fails the test.
     ''' </summary>
     Public Sub Run(ByVal args As String(), ByVal check As Action(Of Song_Bank.Form1))
-        Dim failure As Exception = Nothing
+        Dim failure As Exception = New Exception("The program ended before Form1 was shown")
         Captions.Clear()
         Dim t As New Threading.Thread(
             Sub()
@@ -35,6 +35,7 @@ Friend Module Ui
                     Sub()
                         starter.Stop()
                         Try
+                            failure = Nothing
                             check(main)
                         Catch ex As Exception
                             failure = ex
