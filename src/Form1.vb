@@ -282,9 +282,9 @@ Public Class Form1
         End Try
     End Sub
     ''' <summary>
-    ''' Adds up the on-disk size of every listed song and shows it with a unit. Each step divides
-    ''' the value left by the step before. For example, 3,500,000 bytes becomes 3417.97 KB, and the
-    ''' MB check then compares 3417.97, not the byte count.
+    ''' Adds up the on-disk size of every listed song and shows it with a unit. Each unit is 1024
+    ''' of the one before, so each step compares and divides the value left by 1024. For example,
+    ''' 3,500,000 bytes becomes 3417.97 KB, then 3.34 MB.
     ''' </summary>
     Public Sub countBytes()
         Dim inBytes As Double
@@ -301,17 +301,17 @@ Public Class Form1
             inBytes = inBytes / 1024
 
         End If
-        If inBytes >= 1048576 Then
+        If inBytes >= 1024 Then
             indicator = "MB"
-            inBytes = inBytes / 1048576
+            inBytes = inBytes / 1024
         End If
-        If inBytes >= 1073741824 Then
+        If inBytes >= 1024 Then
             indicator = "GB"
-            inBytes = inBytes / 1073741824
+            inBytes = inBytes / 1024
         End If
-        If inBytes >= 1099511627776 Then
+        If inBytes >= 1024 Then
             indicator = "TB"
-            inBytes = inBytes / 1099511627776
+            inBytes = inBytes / 1024
         End If
         inBytes = Math.Round(inBytes, 2)
         ToolStripStatusLabel5.Text = inBytes & " " & indicator
@@ -463,7 +463,7 @@ Public Class Form1
                         End If
                     End If
                     Dim writer As New IO.StreamWriter(SaveFileDialog1.FileName, False)
-                    writer.Write(name.ToUpper & vbNewLine & vbNewLine & "Written on " & month & "/" & day & "/" & year & " by " & author & vbNewLine & vbNewLine & "Inspired by " & album & vbNewLine & vbNewLine & "In the key of " & scale & vbNewLine & vbNewLine & lyrics)
+                    writer.Write(name.ToUpper & vbNewLine & vbNewLine & "Written on " & month & "/" & day & "/" & year & " by " & author & vbNewLine & vbNewLine & "Inspired by " & album & vbNewLine & vbNewLine & "In the key of " & scale & vbNewLine & vbNewLine & lyrics.Replace("%0A", vbNewLine))
                     writer.Close()
 
                 Catch ex As Exception

@@ -1,3 +1,2 @@
 Public Class WhatsNew
-    Inherits System.Windows.Forms.Form
 End Class
