@@ -289,7 +289,7 @@ Public Class Form1
     Public Sub countBytes()
         Dim inBytes As Double
         For count As Integer = 0 To ListView1.Items.Count - 1
-            inBytes += New System.IO.FileInfo(ListView1.Items(count).Tag).Length
+            If IO.File.Exists(ListView1.Items(count).Tag) Then inBytes += New System.IO.FileInfo(ListView1.Items(count).Tag).Length
         Next
         Dim indicator As String = ""
         If inBytes < 1024 Then
