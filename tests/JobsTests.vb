@@ -1,10 +1,5 @@
 Public Class JobsTests
 
-    ''' <summary>Raises a control's event as Windows would, through its protected On... method.</summary>
-    Private Shared Sub Raise(ByVal c As Control, ByVal onEvent As String, ByVal e As EventArgs)
-        c.GetType().GetMethod(onEvent, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {e})
-    End Sub
-
     Private Shared Function Titles(ByVal main As Song_Bank.Form1) As String()
         Return main.ListView1.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray()
     End Function
@@ -126,7 +121,7 @@ Public Class JobsTests
                    Assert.True(File.Exists(beta))
                    Assert.Equal("2", main.Label1.Text)
                    Ui.Answers.Enqueue(DialogResult.Yes)
-                   Raise(main.ListView1, "OnKeyDown", New KeyEventArgs(Keys.Delete))
+                   Ui.Raise(main.ListView1, "OnKeyDown", New KeyEventArgs(Keys.Delete))
                    Assert.False(File.Exists(beta))
                    Assert.Equal({"Alpha"}, Titles(main))
                    Assert.Equal("1", main.Label1.Text)
@@ -144,7 +139,7 @@ Public Class JobsTests
                    Assert.Equal(alpha, main.ToolTip1.Tag)
                    main.TextBox2.Text = "roof"
                    Assert.Equal(beta, main.ToolTip1.Tag)
-                   Raise(main.TextBox2, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+                   Ui.Raise(main.TextBox2, "OnKeyDown", New KeyEventArgs(Keys.Enter))
                    Assert.Equal("Beta", Song_Bank.My.MyProject.Forms.newsong.sname.Text)
                    Assert.Equal(beta, Song_Bank.My.MyProject.Forms.newsong.Tag)
                End Sub)
@@ -159,9 +154,9 @@ Public Class JobsTests
         Ui.Run(New String() {},
                Sub(main)
                    Assert.Equal({"Alpha", "Beta", "Gamma"}, Titles(main))
-                   Raise(main.ListView1, "OnColumnClick", New ColumnClickEventArgs(2))
+                   Ui.Raise(main.ListView1, "OnColumnClick", New ColumnClickEventArgs(2))
                    Assert.Equal({"Gamma", "Beta", "Alpha"}, Titles(main))
-                   Raise(main.ListView1, "OnColumnClick", New ColumnClickEventArgs(0))
+                   Ui.Raise(main.ListView1, "OnColumnClick", New ColumnClickEventArgs(0))
                    Assert.Equal({"Alpha", "Beta", "Gamma"}, Titles(main))
                End Sub)
     End Sub

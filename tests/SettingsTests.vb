@@ -53,8 +53,7 @@ Public Class SettingsTests
                    Dim tw = Song_Bank.My.MyProject.Forms.PostToTwitter
                    tw.Show()
                    Assert.True(tw.LogInLink.Visible)
-                   GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
-                       Invoke(tw.LogInLink, {New LinkLabelLinkClickedEventArgs(tw.LogInLink.Links(0))})
+                   Ui.Raise(tw.LogInLink, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(tw.LogInLink.Links(0)))
                    Dim s = Song_Bank.My.MyProject.Forms.settings
                    s.SBPW.Text = "secret"
                    s.Button5.PerformClick()

@@ -25,7 +25,7 @@ Public Class WindowsTests
         Ui.WriteSong(folder, "Wind", "2020")
         Ui.Run(New String() {},
                Sub(main)
-                   GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.Label1, {EventArgs.Empty})
+                   Ui.Raise(main.Label1, "OnClick", EventArgs.Empty)
                    Dim t = Song_Bank.My.MyProject.Forms.TrackSong
                    Assert.True(t.Visible)
                    Assert.Equal("Songs in your bank: 3", t.Label1.Text)
