@@ -187,6 +187,7 @@ Public Class Form1
     ''' message, and the form is not shown.
     ''' </summary>
     Public Sub OpenSong(ByVal file As String)
+        newsong.Close()
 
 
         Try
@@ -252,7 +253,7 @@ Public Class Form1
             End If
 
             ' When the song was opened from the command line or the search box with nothing
-            ' selected, this throws. songIndex then keeps whatever value it had before.
+            ' selected, this throws. savesong finds the song's row by its file, not by songIndex.
             Try
                 newsong.songIndex = ListView1.SelectedItems(0).Index
             Catch ex As Exception
@@ -390,6 +391,7 @@ Public Class Form1
     Private Sub Form1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' This needs Ctrl alone, so Ctrl+Shift+N does not open a new song.
         If e.KeyCode = Keys.N AndAlso e.Modifiers = Keys.Control Then
+            newsong.Close()
             newsong.m.Text = My.Computer.Clock.LocalTime.Month.ToString
             newsong.d.Text = My.Computer.Clock.LocalTime.Day.ToString
             newsong.y.Text = My.Computer.Clock.LocalTime.Year.ToString
@@ -408,6 +410,7 @@ Public Class Form1
     End Sub
 
     Private Sub NewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem.Click
+        newsong.Close()
         newsong.m.Text = My.Computer.Clock.LocalTime.Month.ToString
         newsong.d.Text = My.Computer.Clock.LocalTime.Day.ToString
         newsong.y.Text = My.Computer.Clock.LocalTime.Year.ToString

@@ -10,14 +10,26 @@ Public Class newsong
 
     ''' <summary>
     ''' Writes the 21 lines that OpenSong and populate read: a new song into the save folder under
-    ''' its title, an opened one back to its file (Tag). Then Form1's row shows the saved values.
+    ''' its title, an opened one back to its file (Tag). Then the row whose Tag is that file shows
+    ''' the saved values.
     ''' </summary>
     Public Sub savesong()
         If sname.Text.Trim = "" Then
             MsgBox("Please give your song a title before saving it.", MsgBoxStyle.Exclamation, "No Title")
             Exit Sub
         End If
-        If Not isSaved Then Tag = My.Settings.SaveLocation & "\" & sname.Text & ".sb"
+        If Not isSaved Then
+            ' The title names the file, so it holds no character that a Windows file name can't.
+            If sname.Text.IndexOfAny("\/:*?""<>|".ToCharArray) >= 0 Then
+                MsgBox("A song title can't hold any of these characters: \ / : * ? "" < > |", MsgBoxStyle.Exclamation, "Title")
+                Exit Sub
+            End If
+            If IO.File.Exists(My.Settings.SaveLocation & "\" & sname.Text & ".sb") Then
+                MsgBox("A song with this title is already saved. Open it to change it.", MsgBoxStyle.Exclamation, "Song Exists")
+                Exit Sub
+            End If
+            Tag = My.Settings.SaveLocation & "\" & sname.Text & ".sb"
+        End If
         ' Each line ends with a line break, so an empty last line (no instruments yet) is still read.
         IO.File.WriteAllLines(Tag, {sname.Text, m.Text, d.Text, y.Text, inspiration.Text, audioPath, piclabel.Text, Albumtxt.Text,
                                     Join(lyrics.Lines, "%0A"), key, ch1, ch2, ch3, ch4, ch5, ch6, ch7, ch8, ch9, ch10, checks})
@@ -26,7 +38,8 @@ Public Class newsong
         isSaved = True
         Text = IO.Path.GetFileNameWithoutExtension(Tag)
         Dim rows = Form1.ListView1.Items
-        If songIndex < rows.Count AndAlso rows(songIndex).Tag = Tag Then rows.RemoveAt(songIndex)
+        Dim row = rows.Cast(Of ListViewItem).FirstOrDefault(Function(r) r.Tag = Tag)
+        If row IsNot Nothing Then rows.Remove(row)
         Form1.populate(Tag)
         songIndex = rows.Cast(Of ListViewItem).First(Function(r) r.Tag = Tag).Index
         Form1.countBytes()

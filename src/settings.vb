@@ -25,6 +25,7 @@ Public Class settings
         If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             My.Settings.listcolor = ColorDialog1.Color
             Form1.ListView1.DataBindings("ForeColor").ReadValue()
+            Form1.ListView1.Refresh()
         End If
     End Sub
 

@@ -43,7 +43,7 @@ Public Class NewsongTests
     End Sub
 
     <Fact>
-    Public Sub ASavedSongReopensAndSavingItAgainReplacesItsRow()
+    Public Sub ASavedSongReopensBySearchWithAnotherRowSelectedAndSavingItReplacesItsOwnRow()
         Dim folder = Ui.NewBank()
         Ui.WriteSong(folder, "Alpha")
         Dim audio = Path.Combine(folder, "demo.mp3")
@@ -59,7 +59,9 @@ Public Class NewsongTests
                    song.audioPath = audio
                    song.Button4.PerformClick()
                    song.Close()
-                   OpenRow(main, 1)
+                   main.ListView1.Items(0).Selected = True
+                   main.TextBox2.Text = "Echo"
+                   Ui.Raise(main.TextBox2, "OnKeyDown", New KeyEventArgs(Keys.Enter))
                    song = Forms.newsong
                    Assert.Equal({"Echo", "rain", "Grey", "one" & Environment.NewLine & "two", audio, "0"},
                                 {song.sname.Text, song.inspiration.Text, song.Albumtxt.Text, song.lyrics.Text, song.TextBox1.Text, song.key})
@@ -97,15 +99,46 @@ Public Class NewsongTests
     End Sub
 
     <Fact>
-    Public Sub ASongWithoutATitleIsNotSaved()
+    Public Sub EachOpenedSongGetsAFreshWindow()
         Dim folder = Ui.NewBank()
+        Dim pic = Path.Combine(folder, "cover.png"), audio = Path.Combine(folder, "demo.mp3")
+        Using b As New System.Drawing.Bitmap(4, 4)
+            b.Save(pic, System.Drawing.Imaging.ImageFormat.Png)
+        End Using
+        File.WriteAllText(audio, "x")
+        Dim lines = File.ReadAllLines(Ui.WriteSong(folder, "Alpha"))
+        lines(5) = audio
+        lines(6) = pic
+        File.WriteAllLines(Path.Combine(folder, "Alpha.sb"), lines)
+        Ui.WriteSong(folder, "Bravo")
         Ui.Run(New String() {},
                Sub(main)
-                   main.NewToolStripMenuItem.PerformClick()
-                   Forms.newsong.Button4.PerformClick()
-                   Assert.Equal("No Title", Ui.Captions.Last())
-                   Assert.Empty(Directory.GetFiles(folder))
-                   Assert.Empty(main.ListView1.Items)
+                   OpenRow(main, 0)
+                   Assert.NotNull(Forms.newsong.PictureBox1.Image)
+                   main.ListView1.Items(0).Selected = False
+                   OpenRow(main, 1)
+                   Dim song = Forms.newsong
+                   Assert.Equal({"Bravo", "", "", ""}, {song.sname.Text, song.piclabel.Text, song.TextBox1.Text, song.audioPath & ""})
+                   Assert.Null(song.PictureBox1.Image)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ANewSongWithoutAFileNameOfItsOwnIsNotSaved()
+        Dim folder = Ui.NewBank()
+        Dim alpha = Ui.WriteSong(folder, "Alpha")
+        Ui.Run(New String() {},
+               Sub(main)
+                   For Each title In {"", "Rock/Roll", "Alpha"}
+                       main.NewToolStripMenuItem.PerformClick()
+                       Forms.newsong.sname.Text = title
+                       Forms.newsong.Albumtxt.Text = "Red"
+                       Forms.newsong.Button4.PerformClick()
+                   Next
+                   Assert.Equal({"No Title", "Title", "Song Exists"}, Ui.Captions.Skip(Ui.Captions.Count - 3))
+                   Assert.Equal({alpha}, Directory.GetFiles(folder))
+                   Assert.Equal("Blue", File.ReadAllLines(alpha)(7))
+                   Assert.Equal(1, main.ListView1.Items.Count)
                End Sub)
     End Sub
 End Class
