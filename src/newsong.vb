@@ -24,11 +24,12 @@ Public Class newsong
                 MsgBox("A song title can't hold any of these characters: \ / : * ? "" < > |", MsgBoxStyle.Exclamation, "Title")
                 Exit Sub
             End If
-            If IO.File.Exists(My.Settings.SaveLocation & "\" & sname.Text & ".sb") Then
+            Dim file = My.Settings.SaveLocation & "\" & sname.Text & ".sb"
+            If IO.File.Exists(file) Then
                 MsgBox("A song with this title is already saved. Open it to change it.", MsgBoxStyle.Exclamation, "Song Exists")
                 Exit Sub
             End If
-            Tag = My.Settings.SaveLocation & "\" & sname.Text & ".sb"
+            Tag = file
         End If
         ' Each line ends with a line break, so an empty last line (no instruments yet) is still read.
         IO.File.WriteAllLines(Tag, {sname.Text, m.Text, d.Text, y.Text, inspiration.Text, audioPath, piclabel.Text, Albumtxt.Text,
@@ -41,7 +42,6 @@ Public Class newsong
         Dim row = rows.Cast(Of ListViewItem).FirstOrDefault(Function(r) r.Tag = Tag)
         If row IsNot Nothing Then rows.Remove(row)
         Form1.populate(Tag)
-        songIndex = rows.Cast(Of ListViewItem).First(Function(r) r.Tag = Tag).Index
         Form1.countBytes()
     End Sub
 

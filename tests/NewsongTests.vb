@@ -10,14 +10,19 @@ Public Class NewsongTests
         main.OpenContainingFolderToolStripMenuItem.PerformClick()
     End Sub
 
-    <Fact>
-    Public Sub ANewSongIsSavedInTheFileOrderAndListed()
-        Dim folder = Ui.NewBank()
-        Dim pic = Path.Combine(folder, "cover.png"), audio = Path.Combine(folder, "demo.mp3")
+    ''' <summary>Writes a small picture and a stand-in audio file at these paths.</summary>
+    Private Sub PictureAndAudio(ByVal pic As String, ByVal audio As String)
         Using b As New System.Drawing.Bitmap(4, 4)
             b.Save(pic, System.Drawing.Imaging.ImageFormat.Png)
         End Using
         File.WriteAllText(audio, "x")
+    End Sub
+
+    <Fact>
+    Public Sub ANewSongIsSavedInTheFileOrderAndListed()
+        Dim folder = Ui.NewBank()
+        Dim pic = Path.Combine(folder, "cover.png"), audio = Path.Combine(folder, "demo.mp3")
+        PictureAndAudio(pic, audio)
         Ui.Run(New String() {},
                Sub(main)
                    main.NewToolStripMenuItem.PerformClick()
@@ -102,14 +107,12 @@ Public Class NewsongTests
     Public Sub EachOpenedSongGetsAFreshWindow()
         Dim folder = Ui.NewBank()
         Dim pic = Path.Combine(folder, "cover.png"), audio = Path.Combine(folder, "demo.mp3")
-        Using b As New System.Drawing.Bitmap(4, 4)
-            b.Save(pic, System.Drawing.Imaging.ImageFormat.Png)
-        End Using
-        File.WriteAllText(audio, "x")
-        Dim lines = File.ReadAllLines(Ui.WriteSong(folder, "Alpha"))
+        PictureAndAudio(pic, audio)
+        Dim alpha = Ui.WriteSong(folder, "Alpha")
+        Dim lines = File.ReadAllLines(alpha)
         lines(5) = audio
         lines(6) = pic
-        File.WriteAllLines(Path.Combine(folder, "Alpha.sb"), lines)
+        File.WriteAllLines(alpha, lines)
         Ui.WriteSong(folder, "Bravo")
         Ui.Run(New String() {},
                Sub(main)
