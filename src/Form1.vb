@@ -161,7 +161,7 @@ Public Class Form1
 
                 ' Each call overwrites this fixed temp file. The e-mail handler reads it and then
                 ' deletes it.
-                Dim writer As New IO.StreamWriter("C:/TEMP.txt", False)
+                Dim writer As New IO.StreamWriter(IO.Path.Combine(IO.Path.GetTempPath, "TEMP.txt"), False)
                 ' Line breaks are written as "%0A" because this text becomes the body of a mailto
                 ' link, where "%0A" is an encoded newline. Stored lyrics already use the same
                 ' form, so they pass through unchanged.
@@ -524,8 +524,8 @@ Public Class Form1
 
 
             Dim wb As New System.Windows.Forms.WebBrowser
-            Dim text = IO.File.ReadLines("C:/TEMP.txt")(0)
-            Dim body = My.Computer.FileSystem.ReadAllText("C:/TEMP.txt")
+            Dim text = IO.File.ReadLines(IO.Path.Combine(IO.Path.GetTempPath, "TEMP.txt"))(0)
+            Dim body = My.Computer.FileSystem.ReadAllText(IO.Path.Combine(IO.Path.GetTempPath, "TEMP.txt"))
             Dim fName As String
             Dim fPath As String = songFile
             Dim rtnVal As Integer
@@ -533,12 +533,12 @@ Public Class Form1
             rtnVal = GetShortPathName(fPath, fName, 100)
             fName = Microsoft.VisualBasic.Left(fName, rtnVal)
             ' Navigating to a mailto link hands the subject and body to the default mail client.
-            wb.Navigate("mailto:?subject=" & ListView1.SelectedItems(I).Text & "&body=" & body)
+            wb.Navigate("mailto:?subject=" & Uri.EscapeDataString(ListView1.SelectedItems(I).Text) & "&body=" & body.Replace("&", "%26").Replace("#", "%23"))
 
 
         Next
         ' The temp file is deleted only after every selected song has been sent.
-        IO.File.Delete("C:/TEMP.txt")
+        IO.File.Delete(IO.Path.Combine(IO.Path.GetTempPath, "TEMP.txt"))
     End Sub
 
     Private Sub ImportFromToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportFromToolStripMenuItem.Click

@@ -92,12 +92,10 @@ Partial Class PostToFacebook
         '
         'FBPW
         '
-        Me.FBPW.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "FBPW", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.FBPW.Location = New System.Drawing.Point(199, 38)
         Me.FBPW.Name = "FBPW"
         Me.FBPW.Size = New System.Drawing.Size(178, 20)
         Me.FBPW.TabIndex = 2
-        Me.FBPW.Text = My.MySettings.Default.FBPW
         Me.FBPW.UseSystemPasswordChar = True
         '
         'FBUN

@@ -4,7 +4,7 @@ Public Class PostToFacebook
 
     Private Sub PostToFacebook_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         FBUN.Text = My.Settings.FBUN
-        FBPW.Text = My.Settings.FBPW
+        FBPW.Text = Passwords.Unprotect(My.Settings.FBPW)
         Dim s = System.IO.File.ReadAllLines(CStr(Form1.ListView1.SelectedItems.Item(0).Tag))
         TextBox1.Text = "Hey guys! Check out my new song, """ & s(0) & """, made with Song Bank v" & My.Application.Info.Version.Major & "." & My.Application.Info.Version.Minor & "!"
         TextBox2.Text = s(8).Replace("%0A", Environment.NewLine)
@@ -110,11 +110,15 @@ Public Class PostToFacebook
                 For Each element As HtmlElement In WebBrowser1.Document.All
                     If element.GetAttribute("value") = "Publish" Then
                         updtLbl.Text = "Publishing note..."
+                        order = 3
                         element.InvokeMember("click")
                         Application.DoEvents()
                     End If
                 Next
-                order = 3
+                If order = 2 Then
+                    resetFields()
+                    MsgBox("Your note could not be published. Facebook may be facing some technical difficulties. Please try again.", MsgBoxStyle.OkOnly, "Could Not Publish")
+                End If
             Case 3
                 WebBrowser1.Stop()
                 MsgBox("Song successfully published to Facebook!", MsgBoxStyle.OkOnly, "Success!")
@@ -126,7 +130,7 @@ Public Class PostToFacebook
     Private Sub PostToFacebook_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If CheckBox1.Checked = True Then
             My.Settings.FBUN = FBUN.Text
-            My.Settings.FBPW = FBPW.Text
+            My.Settings.FBPW = Passwords.Protect(FBPW.Text)
             My.Settings.Save()
         Else
             My.Settings.FBUN = ""

@@ -24,7 +24,7 @@ Public Class PostToTwitter
         CheckSBLogin()
         If CheckBox1.Checked Then
             TwitUN.Text = My.Settings.TUN
-            TwitPW.Text = My.Settings.TPW
+            TwitPW.Text = Passwords.Unprotect(My.Settings.TPW)
         End If
 
         Dim x = File.ReadAllLines(Form1.ListView1.SelectedItems(0).Tag)
@@ -45,7 +45,7 @@ Public Class PostToTwitter
         ' saved values in place.
         If CheckBox1.Checked Then
             My.Settings.TUN = TwitUN.Text
-            My.Settings.TPW = TwitPW.Text
+            My.Settings.TPW = Passwords.Protect(TwitPW.Text)
             My.Settings.Save()
         End If
     End Sub
@@ -78,10 +78,10 @@ Public Class PostToTwitter
             Case 1
                 For Each asdf As HtmlElement In WebBrowser1.Document.All
                     If asdf.GetAttribute("name") = "email" Then
-                        asdf.SetAttribute("value", "publisher@mail.example")
+                        asdf.SetAttribute("value", My.Settings.SBEmail)
                     End If
                     If asdf.GetAttribute("name") = "password" Then
-                        asdf.SetAttribute("value", "PASSWORD_PLACEHOLDER")
+                        asdf.SetAttribute("value", Passwords.Unprotect(My.Settings.SBPassword))
                     End If
                     If asdf.GetAttribute("value") = "Sign In" Then
                         order = 2
@@ -125,12 +125,12 @@ Public Class PostToTwitter
         ' This is process-wide: it turns off the Expect: 100-continue handshake for every later
         ' request, not just this one.
         Net.ServicePointManager.Expect100Continue = False
-        Dim data As Byte() = Encoding.UTF8.GetBytes("status=" & updateMessage)
+        Dim data As Byte() = Encoding.UTF8.GetBytes("status=" & Uri.EscapeDataString(updateMessage))
         authentication.UploadData("https://twitter.com/statuses/update.xml", data)
     End Sub
 
     Private Sub twitterpost_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles twitterpost.TextChanged
-        If Label6.Text = "140/140" Then Exit Sub
+        If twitterpost.Text.Length > 140 Then Exit Sub
         Label6.Text = twitterpost.Text.Length & "/140"
     End Sub
 

@@ -149,12 +149,10 @@ Partial Class settings
         '
         'SBPW
         '
-        Me.SBPW.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "SBPassword", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SBPW.Location = New System.Drawing.Point(130, 182)
         Me.SBPW.Name = "SBPW"
         Me.SBPW.Size = New System.Drawing.Size(290, 20)
         Me.SBPW.TabIndex = 12
-        Me.SBPW.Text = My.MySettings.Default.SBPassword
         Me.SBPW.UseSystemPasswordChar = True
         '
         'Button1

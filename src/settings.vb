@@ -2,6 +2,10 @@ Public Class settings
     ''' <summary>Set by PostToTwitter's login link: Save then closes this window and refreshes that one.</summary>
     Public doclose As Boolean
 
+    Private Sub settings_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        SBPW.Text = Passwords.Unprotect(My.Settings.SBPassword)
+    End Sub
+
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then TextBox2.Text = OpenFileDialog1.FileName
     End Sub
@@ -30,6 +34,7 @@ Public Class settings
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        My.Settings.SBPassword = Passwords.Protect(SBPW.Text)
         My.Settings.Save()
         If doclose Then
             Close()

@@ -28,27 +28,20 @@ Public Class JobsTests
     End Sub
 
     <Fact>
-    Public Sub EmailBodyIsWrittenToTempFileWithEncodedBreaks()
-        Dim work = Ui.NewBank()
+    Public Sub EmailBodyIsWrittenToTheUsersTempFolderWithEncodedBreaks()
         Ui.WriteSong(Ui.NewBank(), "Alpha")
-        Directory.CreateDirectory(Path.Combine(work, "C:"))
-        Dim before = Environment.CurrentDirectory
-        Environment.CurrentDirectory = work
-        Try
-            Ui.Run(New String() {},
-                   Sub(main)
-                       main.ListView1.Items(0).Selected = True
-                       main.SAVEASFORMAT()
-                   End Sub)
-        Finally
-            Environment.CurrentDirectory = before
-        End Try
+        Ui.Run(New String() {},
+               Sub(main)
+                   main.ListView1.Items(0).Selected = True
+                   main.SAVEASFORMAT()
+               End Sub)
+        Assert.Empty(Ui.Captions)
         Assert.Equal("ALPHA%0A%0AWritten on 5/6/2020 by " & Environment.UserName & "%0A%0AInspired by the sea%0A%0AIn the key of C%0A%0Afirst line%0Asecond line",
-                     File.ReadAllText(Path.Combine(work, "C:", "TEMP.txt")))
+                     File.ReadAllText(Path.Combine(Path.GetTempPath(), "TEMP.txt")))
     End Sub
 
     <Fact>
-    Public Sub FacebookFillsFromTheSongAsksForBothFieldsAndResetsWithoutConnection()
+    Public Sub FacebookFillsFromTheSongAsksForBothFieldsResetsWithoutConnectionAndKeepsNoPlainPassword()
         Ui.WriteSong(Ui.NewBank(), "Alpha")
         Ui.Run(New String() {},
                Sub(main)
@@ -62,16 +55,22 @@ Public Class JobsTests
                    fb.Button1.PerformClick()
                    fb.TextBox2.Text = body
                    fb.FBUN.Text = "me@mail.example"
-                   fb.FBPW.Text = "pw"
+                   fb.FBPW.Text = "hunter2pw"
                    fb.Button1.PerformClick()
                    Assert.Equal({"Please Fill Out Both Fields", "Could Not Connect to Facebook"}, Ui.Captions)
                    Assert.True(fb.Button1.Enabled AndAlso fb.FBUN.Enabled AndAlso fb.FBPW.Enabled)
                    Assert.Equal("Post to Facebook", fb.Button1.Text)
+                   Assert.DoesNotContain("hunter2pw", Song_Bank.My.MySettings.Default.FBPW)
+                   fb.CheckBox1.Checked = True
+                   fb.Close()
+                   Assert.DoesNotContain("hunter2pw", Song_Bank.My.MySettings.Default.FBPW)
+                   main.ToFacebookToolStripMenuItem.PerformClick()
+                   Assert.Equal("hunter2pw", Song_Bank.My.MyProject.Forms.PostToFacebook.FBPW.Text)
                End Sub)
     End Sub
 
     <Fact>
-    Public Sub TwitterFillsTitleAndTweetFromTheSong()
+    Public Sub TwitterFillsTitleAndTweetFromTheSongCountsItAndKeepsNoPlainPassword()
         Ui.WriteSong(Ui.NewBank(), "Alpha")
         Ui.Run(New String() {},
                Sub(main)
@@ -80,6 +79,15 @@ Public Class JobsTests
                    tw.Show()
                    Assert.Equal("Alpha", tw.songlbl.Text)
                    Assert.Contains("""Alpha""", tw.twitterpost.Text)
+                   tw.twitterpost.Text = New String("x"c, 140)
+                   tw.twitterpost.Text = "short"
+                   Assert.Equal("5/140", tw.Label6.Text)
+                   tw.CheckBox1.Checked = True
+                   tw.TwitPW.Text = "hunter2pw"
+                   tw.Close()
+                   Assert.DoesNotContain("hunter2pw", Song_Bank.My.MySettings.Default.TPW)
+                   Song_Bank.My.MyProject.Forms.PostToTwitter.Show()
+                   Assert.Equal("hunter2pw", Song_Bank.My.MyProject.Forms.PostToTwitter.TwitPW.Text)
                End Sub)
     End Sub
 

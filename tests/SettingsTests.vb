@@ -40,7 +40,7 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
-    Public Sub SavingAfterTheTwitterLoginLinkClosesSettingsAndShowsWhoIsLoggedIn()
+    Public Sub SavingAfterTheTwitterLoginLinkClosesSettingsShowsWhoIsLoggedInAndKeepsNoPlainPassword()
         Ui.WriteSong(Ui.NewBank(), "Alpha")
         With Song_Bank.My.MySettings.Default
             .SBUserName = "ada"
@@ -60,6 +60,9 @@ Public Class SettingsTests
                    Assert.True(s.IsDisposed)
                    Assert.False(tw.LogInLink.Visible)
                    Assert.Equal("You are currently logged in as ada", tw.loggedinas.Text)
+                   Assert.DoesNotContain("secret", Song_Bank.My.MySettings.Default.SBPassword)
+                   Song_Bank.My.MyProject.Forms.settings.Show()
+                   Assert.Equal("secret", Song_Bank.My.MyProject.Forms.settings.SBPW.Text)
                End Sub)
     End Sub
 End Class
