@@ -43,6 +43,7 @@ Public Class JobsTests
     <Fact>
     Public Sub FacebookFillsFromTheSongAsksForBothFieldsResetsWithoutConnectionAndKeepsNoPlainPassword()
         Ui.WriteSong(Ui.NewBank(), "Alpha")
+        Song_Bank.My.MySettings.Default.FBPW = ""
         Ui.Run(New String() {},
                Sub(main)
                    main.ListView1.Items(0).Selected = True
