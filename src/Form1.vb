@@ -10,6 +10,9 @@ Public Class Form1
        (ByVal lpszLongPath As String, ByVal lpszShortPath As String, _
         ByVal cchBuffer As Integer) As Integer
 
+    ''' <summary>The e-mail body that SAVEASFORMAT writes and the e-mail handler reads, in the user's temp folder.</summary>
+    Private ReadOnly emailBodyFile As String = IO.Path.Combine(IO.Path.GetTempPath, "TEMP.txt")
+
     ''' <summary>
     ''' Associates .sb files with this executable under HKEY_CLASSES_ROOT. Writing there usually
     ''' needs elevation. On failure the user is told how to associate the files by hand, and startup
@@ -161,7 +164,7 @@ Public Class Form1
 
                 ' Each call overwrites this fixed temp file. The e-mail handler reads it and then
                 ' deletes it.
-                Dim writer As New IO.StreamWriter(IO.Path.Combine(IO.Path.GetTempPath, "TEMP.txt"), False)
+                Dim writer As New IO.StreamWriter(emailBodyFile, False)
                 ' Line breaks are written as "%0A" because this text becomes the body of a mailto
                 ' link, where "%0A" is an encoded newline. Stored lyrics already use the same
                 ' form, so they pass through unchanged.
@@ -524,8 +527,8 @@ Public Class Form1
 
 
             Dim wb As New System.Windows.Forms.WebBrowser
-            Dim text = IO.File.ReadLines(IO.Path.Combine(IO.Path.GetTempPath, "TEMP.txt"))(0)
-            Dim body = My.Computer.FileSystem.ReadAllText(IO.Path.Combine(IO.Path.GetTempPath, "TEMP.txt"))
+            Dim text = IO.File.ReadLines(emailBodyFile)(0)
+            Dim body = My.Computer.FileSystem.ReadAllText(emailBodyFile)
             Dim fName As String
             Dim fPath As String = songFile
             Dim rtnVal As Integer
@@ -538,7 +541,7 @@ Public Class Form1
 
         Next
         ' The temp file is deleted only after every selected song has been sent.
-        IO.File.Delete(IO.Path.Combine(IO.Path.GetTempPath, "TEMP.txt"))
+        IO.File.Delete(emailBodyFile)
     End Sub
 
     Private Sub ImportFromToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportFromToolStripMenuItem.Click
