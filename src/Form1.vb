@@ -33,18 +33,17 @@ Public Class Form1
         For Each item As ListViewItem In ListView1.Items
             If item.Tag.trim = SBFile.Trim Then Exit Sub
         Next
-        Dim fileNoExt As String = IO.Path.GetFileNameWithoutExtension(SBFile)
-        Dim inspiration As String = System.IO.File.ReadLines(SBFile)(0)
+        Dim title As String = System.IO.File.ReadLines(SBFile)(0)
         Dim month As String = System.IO.File.ReadLines(SBFile)(1)
         Dim day As String = System.IO.File.ReadLines(SBFile)(2)
         Dim year As String = System.IO.File.ReadLines(SBFile)(3)
-        Dim album As String = System.IO.File.ReadLines(SBFile)(4)
-        Dim audio As String = System.IO.File.ReadLines(SBFile)(7)
+        Dim inspiration As String = System.IO.File.ReadLines(SBFile)(4)
+        Dim album As String = System.IO.File.ReadLines(SBFile)(7)
         Dim lyrics As String = System.IO.File.ReadLines(SBFile)(8)
-        Dim item2 As New ListViewItem(inspiration, 0)
+        Dim item2 As New ListViewItem(title, 0)
         item2.SubItems.Add(month & "/" & day & "/" & year)
+        item2.SubItems.Add(inspiration)
         item2.SubItems.Add(album)
-        item2.SubItems.Add(audio)
         Try
             Dim lyrics2 As String = lyrics.Replace("%0A", Environment.NewLine)
             item2.SubItems.Add(lyrics2)
@@ -136,10 +135,10 @@ Public Class Form1
                 Dim month As String = System.IO.File.ReadLines(songFile)(1)
                 Dim day As String = System.IO.File.ReadLines(songFile)(2)
                 Dim year As String = System.IO.File.ReadLines(songFile)(3)
-                Dim album As String = System.IO.File.ReadLines(songFile)(4)
-                Dim picturePath As String = System.IO.File.ReadLines(songFile)(5)
-                Dim audioPath As String = System.IO.File.ReadLines(songFile)(6)
-                Dim audio As String = System.IO.File.ReadLines(songFile)(7)
+                Dim inspiration As String = System.IO.File.ReadLines(songFile)(4)
+                Dim audioPath As String = System.IO.File.ReadLines(songFile)(5)
+                Dim picturePath As String = System.IO.File.ReadLines(songFile)(6)
+                Dim album As String = System.IO.File.ReadLines(songFile)(7)
                 Dim lyrics As String = System.IO.File.ReadLines(songFile)(8)
                 Dim scale As String = ipanel.ComboBox1.Items(System.IO.File.ReadLines(songFile)(9)).ToString
                 Dim ch1 As String = System.IO.File.ReadLines(songFile)(10)
@@ -168,7 +167,7 @@ Public Class Form1
                 ' Line breaks are written as "%0A" because this text becomes the body of a mailto
                 ' link, where "%0A" is an encoded newline. Stored lyrics already use the same
                 ' form, so they pass through unchanged.
-                writer.Write(name.ToUpper & "%0A%0AWritten on " & month & "/" & day & "/" & year & " by " & author & "%0A%0AInspired by " & album & "%0A%0AIn the key of " & scale & "%0A%0A" & lyrics)
+                writer.Write(name.ToUpper & "%0A%0AWritten on " & month & "/" & day & "/" & year & " by " & author & "%0A%0AInspired by " & inspiration & "%0A%0AIn the key of " & scale & "%0A%0A" & lyrics)
                 writer.Close()
 
             Catch ex As Exception
@@ -198,10 +197,10 @@ Public Class Form1
             Dim month As String = System.IO.File.ReadLines(file)(1)
             Dim day As String = System.IO.File.ReadLines(file)(2)
             Dim year As String = System.IO.File.ReadLines(file)(3)
-            Dim album As String = System.IO.File.ReadLines(file)(4)
+            Dim inspiration As String = System.IO.File.ReadLines(file)(4)
             Dim audioPath As String = System.IO.File.ReadLines(file)(5)
             Dim picturePath As String = System.IO.File.ReadLines(file)(6)
-            Dim audio As String = System.IO.File.ReadLines(file)(7)
+            Dim album As String = System.IO.File.ReadLines(file)(7)
             Dim lyrics As String = System.IO.File.ReadLines(file)(8)
             Dim scale As String = System.IO.File.ReadLines(file)(9)
             Dim ch1 As String = System.IO.File.ReadLines(file)(10)
@@ -226,15 +225,14 @@ Public Class Form1
             newsong.m.Text = month
             newsong.d.Text = day
             newsong.y.Text = year
-            newsong.inspiration.Text = album
-            newsong.Albumtxt.Text = audio
+            newsong.inspiration.Text = inspiration
+            newsong.Albumtxt.Text = album
             newsong.key = scale
             newsong.ch1 = ch1
             newsong.ch2 = ch2
             newsong.ch3 = ch3
             newsong.ch4 = ch4
             newsong.ch5 = ch5
-            newsong.ch6 = ch6
             newsong.ch6 = ch6
             newsong.ch7 = ch7
             newsong.ch8 = ch8
@@ -298,7 +296,6 @@ Public Class Form1
         Dim indicator As String = ""
         If inBytes < 1024 Then
             indicator = "Bytes"
-            inBytes = inBytes
         End If
         If inBytes >= 1024 Then
             indicator = "KB"
@@ -339,7 +336,7 @@ Public Class Form1
             populate(file)
         Next
 
-        'For every new entry inside the text file, split and populate
+        ' Every file remembered in ExtraExtra, one per line
         Dim lines = My.Settings.ExtraExtra.Split(vbLf)
         For currentLine As Integer = 0 To lines.Length - 1
             Dim s As String = lines(currentLine)
@@ -436,10 +433,10 @@ Public Class Form1
                     Dim month As String = System.IO.File.ReadLines(songFile)(1)
                     Dim day As String = System.IO.File.ReadLines(songFile)(2)
                     Dim year As String = System.IO.File.ReadLines(songFile)(3)
-                    Dim album As String = System.IO.File.ReadLines(songFile)(4)
-                    Dim picturePath As String = System.IO.File.ReadLines(songFile)(5)
-                    Dim audioPath As String = System.IO.File.ReadLines(songFile)(6)
-                    Dim audio As String = System.IO.File.ReadLines(songFile)(7)
+                    Dim inspiration As String = System.IO.File.ReadLines(songFile)(4)
+                    Dim audioPath As String = System.IO.File.ReadLines(songFile)(5)
+                    Dim picturePath As String = System.IO.File.ReadLines(songFile)(6)
+                    Dim album As String = System.IO.File.ReadLines(songFile)(7)
                     Dim lyrics As String = System.IO.File.ReadLines(songFile)(8)
                     Dim scale As String = ipanel.ComboBox1.Items(System.IO.File.ReadLines(songFile)(9)).ToString
                     Dim ch1 As String = System.IO.File.ReadLines(songFile)(10)
@@ -469,7 +466,7 @@ Public Class Form1
                         End If
                     End If
                     Dim writer As New IO.StreamWriter(SaveFileDialog1.FileName, False)
-                    writer.Write(name.ToUpper & vbNewLine & vbNewLine & "Written on " & month & "/" & day & "/" & year & " by " & author & vbNewLine & vbNewLine & "Inspired by " & album & vbNewLine & vbNewLine & "In the key of " & scale & vbNewLine & vbNewLine & lyrics.Replace("%0A", vbNewLine))
+                    writer.Write(name.ToUpper & vbNewLine & vbNewLine & "Written on " & month & "/" & day & "/" & year & " by " & author & vbNewLine & vbNewLine & "Inspired by " & inspiration & vbNewLine & vbNewLine & "In the key of " & scale & vbNewLine & vbNewLine & lyrics.Replace("%0A", vbNewLine))
                     writer.Close()
 
                 Catch ex As Exception
@@ -523,17 +520,12 @@ Public Class Form1
             Dim songFile As String
             songFile = ListView1.SelectedItems(I).Tag
 
-            Dim coverphotoHyperlink As String = IO.File.ReadLines(songFile)(5)
-
-
             Dim wb As New System.Windows.Forms.WebBrowser
-            Dim text = IO.File.ReadLines(emailBodyFile)(0)
             Dim body = My.Computer.FileSystem.ReadAllText(emailBodyFile)
             Dim fName As String
-            Dim fPath As String = songFile
             Dim rtnVal As Integer
             fName = Space(100)
-            rtnVal = GetShortPathName(fPath, fName, 100)
+            rtnVal = GetShortPathName(songFile, fName, 100)
             fName = Microsoft.VisualBasic.Left(fName, rtnVal)
             ' Navigating to a mailto link hands the subject and body to the default mail client.
             wb.Navigate("mailto:?subject=" & Uri.EscapeDataString(ListView1.SelectedItems(I).Text) & "&body=" & body.Replace("&", "%26").Replace("#", "%23"))
@@ -617,7 +609,7 @@ Public Class Form1
     ''' </summary>
     Private Sub ListView1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListView1.SelectedIndexChanged
         Try
-            Dim ex = ListView1.SelectedItems(0).Text
+            Dim selectedTitle = ListView1.SelectedItems(0).Text
 
             ExportToTextFileToolStripMenuItem.Enabled = True
         Catch ex As Exception
@@ -686,7 +678,7 @@ Public Class Form1
     ''' </summary>
     Private Sub ContextMenuStrip1_Opening(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ContextMenuStrip1.Opening
         Try
-            Dim ex = ListView1.SelectedItems(0).Text
+            Dim selectedTitle = ListView1.SelectedItems(0).Text
         Catch ex As Exception
             e.Cancel = True
         End Try
