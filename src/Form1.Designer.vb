@@ -38,7 +38,7 @@ Partial Class Form1
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.NewToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ExportToTextFileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ExportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TextFileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SongBankFileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
@@ -65,13 +65,13 @@ Partial Class Form1
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.OpenContainingFolderToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.OpenSongToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DeleteSongToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SendToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToFacebookToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToTwitterToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToMailRecipientToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.OpenContainingFolderToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.OpenContainingFolderToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ListView1 = New System.Windows.Forms.ListView()
         Me.Title = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
         Me.Created2 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
@@ -179,7 +179,7 @@ Partial Class Form1
         Me.MenuStrip1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.MenuStrip1.Dock = System.Windows.Forms.DockStyle.Left
         Me.MenuStrip1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewToolStripMenuItem, Me.ExportToTextFileToolStripMenuItem, Me.ImportFromToolStripMenuItem, Me.HelpToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewToolStripMenuItem, Me.ExportToolStripMenuItem, Me.ImportFromToolStripMenuItem, Me.HelpToolStripMenuItem})
         Me.MenuStrip1.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.VerticalStackWithOverflow
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
@@ -195,14 +195,14 @@ Partial Class Form1
         Me.NewToolStripMenuItem.Size = New System.Drawing.Size(72, 20)
         Me.NewToolStripMenuItem.Text = "New"
         '
-        'ExportToTextFileToolStripMenuItem
+        'ExportToolStripMenuItem
         '
-        Me.ExportToTextFileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TextFileToolStripMenuItem, Me.SongBankFileToolStripMenuItem, Me.ToolStripSeparator1, Me.ToFacebookToolStripMenuItem, Me.ToTwitterToolStripMenuItem, Me.EmailToolStripMenuItem})
-        Me.ExportToTextFileToolStripMenuItem.Enabled = False
-        Me.ExportToTextFileToolStripMenuItem.Image = CType(resources.GetObject("ExportToTextFileToolStripMenuItem.Image"), System.Drawing.Image)
-        Me.ExportToTextFileToolStripMenuItem.Name = "ExportToTextFileToolStripMenuItem"
-        Me.ExportToTextFileToolStripMenuItem.Size = New System.Drawing.Size(72, 20)
-        Me.ExportToTextFileToolStripMenuItem.Text = "Export..."
+        Me.ExportToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TextFileToolStripMenuItem, Me.SongBankFileToolStripMenuItem, Me.ToolStripSeparator1, Me.ToFacebookToolStripMenuItem, Me.ToTwitterToolStripMenuItem, Me.EmailToolStripMenuItem})
+        Me.ExportToolStripMenuItem.Enabled = False
+        Me.ExportToolStripMenuItem.Image = CType(resources.GetObject("ExportToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.ExportToolStripMenuItem.Name = "ExportToolStripMenuItem"
+        Me.ExportToolStripMenuItem.Size = New System.Drawing.Size(72, 20)
+        Me.ExportToolStripMenuItem.Text = "Export..."
         '
         'TextFileToolStripMenuItem
         '
@@ -379,15 +379,15 @@ Partial Class Form1
         '
         'ContextMenuStrip1
         '
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenContainingFolderToolStripMenuItem, Me.DeleteSongToolStripMenuItem, Me.SendToolStripMenuItem, Me.OpenContainingFolderToolStripMenuItem1})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenSongToolStripMenuItem, Me.DeleteSongToolStripMenuItem, Me.SendToolStripMenuItem, Me.OpenContainingFolderToolStripMenuItem})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
         Me.ContextMenuStrip1.Size = New System.Drawing.Size(202, 92)
         '
-        'OpenContainingFolderToolStripMenuItem
+        'OpenSongToolStripMenuItem
         '
-        Me.OpenContainingFolderToolStripMenuItem.Name = "OpenContainingFolderToolStripMenuItem"
-        Me.OpenContainingFolderToolStripMenuItem.Size = New System.Drawing.Size(201, 22)
-        Me.OpenContainingFolderToolStripMenuItem.Text = "Open Song"
+        Me.OpenSongToolStripMenuItem.Name = "OpenSongToolStripMenuItem"
+        Me.OpenSongToolStripMenuItem.Size = New System.Drawing.Size(201, 22)
+        Me.OpenSongToolStripMenuItem.Text = "Open Song"
         '
         'DeleteSongToolStripMenuItem
         '
@@ -424,11 +424,11 @@ Partial Class Form1
         Me.ToMailRecipientToolStripMenuItem.Size = New System.Drawing.Size(166, 22)
         Me.ToMailRecipientToolStripMenuItem.Text = "To Mail Recipient"
         '
-        'OpenContainingFolderToolStripMenuItem1
+        'OpenContainingFolderToolStripMenuItem
         '
-        Me.OpenContainingFolderToolStripMenuItem1.Name = "OpenContainingFolderToolStripMenuItem1"
-        Me.OpenContainingFolderToolStripMenuItem1.Size = New System.Drawing.Size(201, 22)
-        Me.OpenContainingFolderToolStripMenuItem1.Text = "Open Containing Folder"
+        Me.OpenContainingFolderToolStripMenuItem.Name = "OpenContainingFolderToolStripMenuItem"
+        Me.OpenContainingFolderToolStripMenuItem.Size = New System.Drawing.Size(201, 22)
+        Me.OpenContainingFolderToolStripMenuItem.Text = "Open Containing Folder"
         '
         'ListView1
         '
@@ -530,7 +530,7 @@ Partial Class Form1
     Friend WithEvents ToolStripStatusLabel6 As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents NewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ExportToTextFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TextFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
@@ -555,13 +555,13 @@ Partial Class Form1
     Friend WithEvents ToFacebookToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToTwitterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents OpenContainingFolderToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenSongToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DeleteSongToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SendToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToFacebookToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToTwitterToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToMailRecipientToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents OpenContainingFolderToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenContainingFolderToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents WhatsNewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents VisitDallavexToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -611,10 +611,10 @@ Public Class Form1
         Try
             Dim selectedTitle = ListView1.SelectedItems(0).Text
 
-            ExportToTextFileToolStripMenuItem.Enabled = True
+            ExportToolStripMenuItem.Enabled = True
         Catch ex As Exception
 
-            ExportToTextFileToolStripMenuItem.Enabled = False
+            ExportToolStripMenuItem.Enabled = False
         End Try
     End Sub
 
@@ -684,16 +684,13 @@ Public Class Form1
         End Try
     End Sub
 
-    Private Sub OpenContainingFolderToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenContainingFolderToolStripMenuItem1.Click
+    Private Sub OpenContainingFolderToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenContainingFolderToolStripMenuItem.Click
         ' "/select," opens Explorer on the folder with the song file highlighted. The quotes keep
         ' paths with spaces intact.
         Shell("explorer /select,""" & ListView1.SelectedItems(0).Tag & """", vbNormalFocus)
     End Sub
 
-    ''' <summary>
-    ''' In the designer this item is labelled "Open Song".
-    ''' </summary>
-    Private Sub OpenContainingFolderToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenContainingFolderToolStripMenuItem.Click
+    Private Sub OpenSongToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenSongToolStripMenuItem.Click
         OpenSong(ListView1.SelectedItems(0).Tag)
     End Sub
 

@@ -7,7 +7,7 @@ Public Class NewsongTests
     ''' <summary>Opens the listed row as the context menu's "Open Song" does.</summary>
     Private Sub OpenRow(ByVal main As Song_Bank.Form1, ByVal index As Integer)
         main.ListView1.Items(index).Selected = True
-        main.OpenContainingFolderToolStripMenuItem.PerformClick()
+        main.OpenSongToolStripMenuItem.PerformClick()
     End Sub
 
     ''' <summary>Writes a small picture and a stand-in audio file at these paths.</summary>
