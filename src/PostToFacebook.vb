@@ -5,7 +5,7 @@ Public Class PostToFacebook
     Private Sub PostToFacebook_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         FBUN.Text = My.Settings.FBUN
         FBPW.Text = Passwords.Unprotect(My.Settings.FBPW)
-        Dim s = System.IO.File.ReadAllLines(CStr(Form1.ListView1.SelectedItems.Item(0).Tag))
+        Dim s = System.IO.File.ReadAllLines(Form1.ListView1.SelectedItems.Item(0).Tag)
         TextBox1.Text = "Hey guys! Check out my new song, """ & s(0) & """, made with Song Bank v" & My.Application.Info.Version.Major & "." & My.Application.Info.Version.Minor & "!"
         TextBox2.Text = s(8).Replace("%0A", Environment.NewLine)
         updtLbl.Text = "Preparing to publish """ & s(0) & """..."

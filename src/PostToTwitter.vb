@@ -20,7 +20,7 @@ Public Class PostToTwitter
         End If
     End Sub
 
-    Private Sub PodtToTwitter_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PostToTwitter_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         CheckSBLogin()
         If CheckBox1.Checked Then
             TwitUN.Text = My.Settings.TUN
@@ -63,36 +63,36 @@ Public Class PostToTwitter
         ' handled by the next case.
         Select Case order
             Case 0
-                For Each asdf As HtmlElement In WebBrowser1.Document.All
-                    If asdf.InnerText = "Sign Out" Then
-                        asdf.InvokeMember("click")
+                For Each element As HtmlElement In WebBrowser1.Document.All
+                    If element.InnerText = "Sign Out" Then
+                        element.InvokeMember("click")
                     End If
-                    If asdf.GetAttribute("title") = "Sign In" Then
+                    If element.GetAttribute("title") = "Sign In" Then
                         order = 1
-                        asdf.InvokeMember("click")
+                        element.InvokeMember("click")
                     End If
-                    If asdf.InnerText = "Return home" Then
-                        asdf.InvokeMember("click")
+                    If element.InnerText = "Return home" Then
+                        element.InvokeMember("click")
                     End If
                 Next
             Case 1
-                For Each asdf As HtmlElement In WebBrowser1.Document.All
-                    If asdf.GetAttribute("name") = "email" Then
-                        asdf.SetAttribute("value", My.Settings.SBEmail)
+                For Each element As HtmlElement In WebBrowser1.Document.All
+                    If element.GetAttribute("name") = "email" Then
+                        element.SetAttribute("value", My.Settings.SBEmail)
                     End If
-                    If asdf.GetAttribute("name") = "password" Then
-                        asdf.SetAttribute("value", Passwords.Unprotect(My.Settings.SBPassword))
+                    If element.GetAttribute("name") = "password" Then
+                        element.SetAttribute("value", Passwords.Unprotect(My.Settings.SBPassword))
                     End If
-                    If asdf.GetAttribute("value") = "Sign In" Then
+                    If element.GetAttribute("value") = "Sign In" Then
                         order = 2
-                        asdf.InvokeMember("click")
+                        element.InvokeMember("click")
                     End If
                 Next
             Case 2
-                For Each asdf As HtmlElement In WebBrowser1.Document.All
-                    If asdf.InnerText = "Post New Entry" Then
+                For Each element As HtmlElement In WebBrowser1.Document.All
+                    If element.InnerText = "Post New Entry" Then
                         order = 3
-                        asdf.InvokeMember("click")
+                        element.InvokeMember("click")
                     End If
                 Next
             Case 3
@@ -107,10 +107,10 @@ Public Class PostToTwitter
                 End Try
             Case 4
                 Try
-                    For Each asdf As HtmlElement In WebBrowser1.Document.All
+                    For Each element As HtmlElement In WebBrowser1.Document.All
                         ' Every element whose text matches the title opens its own message box.
-                        If asdf.InnerText = songlbl.Text Then
-                            MsgBox(asdf.GetAttribute("href"))
+                        If element.InnerText = songlbl.Text Then
+                            MsgBox(element.GetAttribute("href"))
                         End If
                     Next
                 Catch ex As Exception
@@ -134,7 +134,7 @@ Public Class PostToTwitter
         Label6.Text = twitterpost.Text.Length & "/140"
     End Sub
 
-    Public Sub hjfhjkdsh()
+    Public Sub OpenNewEntryPage()
         Select Case WebBrowser1.Url.ToString
             Case "http://tunejournal.example/apps/auth/login?"
                 Dim elements = WebBrowser1.Document.All
